@@ -9,7 +9,7 @@ Public Class Main
         VMemLbl.Text = "Available Virtual Memory: " & Convert.ToString(vmem) & "%"
         Dim pmem As Double = Math.Truncate((My.Computer.Info.AvailablePhysicalMemory / My.Computer.Info.TotalPhysicalMemory) * 100)
         PMemLbl.Text = "Available Physical Memory: " & Convert.ToString(pmem) & "%"
-        OSNameLbl.Text = "Computer Name: " & My.Computer.Info.OSFullName
+        OSNameLbl.Text = "OS Name: " & My.Computer.Info.OSFullName
         VersionLbl.Text = "Version: " & My.Computer.Info.OSVersion
         PlatformLbl.Text = "Platform: " & My.Computer.Info.OSPlatform
         LanguageLbl.Text = "Current Language: " & My.Computer.Info.InstalledUICulture.ToString
